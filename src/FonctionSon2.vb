@@ -328,4 +328,9 @@ Module FonctionSon2
         End With
         SuspendreEchoCar = False
     End Sub
+    ''' <summary>
+    ''' SQUELETTE (issue 4) : lettres muettes.
+    ''' </summary>
+    Public Sub traitementMuette(ByVal couleur As Color)
+    End Sub
 End Module

@@ -1,0 +1,4 @@
+' SQUELETTE.
+Public Class BtLettres
+    Inherits Form
+End Class

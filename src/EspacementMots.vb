@@ -1,0 +1,4 @@
+' SQUELETTE.
+Public Class EspacementMots
+    Inherits Form
+End Class

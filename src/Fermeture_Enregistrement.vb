@@ -1,0 +1,4 @@
+' SQUELETTE.
+Public Class Fermeture_Enregistrement
+    Inherits Form
+End Class

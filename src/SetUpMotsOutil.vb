@@ -1,0 +1,4 @@
+' SQUELETTE.
+Public Class SetUpMotsOutil
+    Inherits Form
+End Class
