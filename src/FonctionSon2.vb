@@ -329,8 +329,29 @@ Module FonctionSon2
         SuspendreEchoCar = False
     End Sub
     ''' <summary>
-    ''' SQUELETTE (issue 4) : lettres muettes.
+    ''' Colours with colorierMuette the letters of each word of Mots that are not heard: a leading
+    ''' h; one or two final letters among s, t, d, x, p, z (chats, grand, est); and a final e after
+    ''' a consonant, alone or before a final s (table, tables), when the word without that s has
+    ''' more than two letters (so le and les keep their e).
     ''' </summary>
     Public Sub traitementMuette(ByVal couleur As Color)
+        For i = 0 To UBound(Mots)
+            Dim mot As String = Mots(i)
+            If mot.Length < 2 Then Continue For
+            If mot(0) = "h"c Then
+                colorierMuette(placeMots(i), 1, couleur)
+            End If
+            Dim fin As Integer = mot.Length
+            Do While fin > 1 AndAlso mot.Length - fin < 2 AndAlso "stdxpz".IndexOf(mot(fin - 1)) >= 0
+                fin -= 1
+            Loop
+            If (fin = mot.Length OrElse mot.Substring(fin) = "s") AndAlso fin > 2 AndAlso mot(fin - 1) = "e"c _
+                AndAlso Char.IsLetter(mot(fin - 2)) AndAlso Not liste_voyelles.Contains(CStr(mot(fin - 2))) Then
+                fin -= 1
+            End If
+            If fin < mot.Length Then
+                colorierMuette(placeMots(i) + fin, mot.Length - fin, couleur)
+            End If
+        Next
     End Sub
 End Module
