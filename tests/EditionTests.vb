@@ -1,0 +1,231 @@
+Imports System.Reflection
+
+''' <summary>Réponses aux dialogues de Mono : fichier et couleur.</summary>
+Friend Module Reponses
+    ''' <summary>Écrit le chemin dans la zone « File name » et clique Open ou Save.</summary>
+    Public Function Fichier(ByVal chemin As String) As Action(Of Form)
+        Return Sub(f)
+                   f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = chemin
+                   f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open" Or b.Text = "Save").PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>Clique la case de base de cette couleur, puis OK.</summary>
+    Public Function Couleur(ByVal voulue As Color) As Action(Of Form)
+        Return Sub(f)
+                   Dim cas = f.Controls.Cast(Of Control)().First(Function(x) x.GetType().Name = "BaseColorControl").Controls.Cast(Of Control)() _
+                       .First(Function(x) voulue.Equals(x.GetType().GetProperty("InternalColor")?.GetValue(x)))
+                   cas.GetType().GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(cas, {EventArgs.Empty})
+                   f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+               End Sub
+    End Function
+End Module
+
+''' <summary>Menu Fichier de l'éditeur.</summary>
+Public Class FichierTests
+    <Fact>
+    Public Sub NouveauVideLeTexte()
+        UI.Run(Sub()
+                   Forms.Editeur.RichTextBox1.Text = "un texte"
+                   Forms.Editeur.NouveauToolStripMenuItem.PerformClick()
+                   Assert.Equal("", Forms.Editeur.RichTextBox1.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OuvrirChargeTxtEtRtf()
+        UI.Run(Sub()
+                   Dim r = Forms.Editeur.RichTextBox1
+                   Dim txt = Path.Combine(Path.GetTempPath(), "ouvrir.txt"), rtf = Path.ChangeExtension(txt, ".rtf")
+                   File.WriteAllText(txt, "texte simple")
+                   r.Text = "riche" : r.SelectAll() : r.SelectionColor = Color.Red : r.SaveFile(rtf)
+                   UI.Dialogue(Sub() Forms.Editeur.OuvrirToolStripMenuItem.PerformClick(), Fichier(txt))
+                   Assert.Equal("texte simple", r.Text)
+                   UI.Dialogue(Sub() Forms.Editeur.Ouvrir1.PerformClick(), Fichier(rtf))
+                   Assert.Equal("riche", r.Text.TrimEnd())
+                   r.Select(1, 1)
+                   Assert.Equal(Color.Red.ToArgb(), r.SelectionColor.ToArgb())
+                   r.Clear()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EnregistrerEcritUnRtfQuiSeRouvre()
+        UI.Run(Sub()
+                   Dim r = Forms.Editeur.RichTextBox1
+                   Dim rtf = Path.Combine(Path.GetTempPath(), "enregistrer.rtf")
+                   File.Delete(rtf)
+                   r.Text = "vert et noir" : r.Select(0, 4) : r.SelectionColor = Color.Green
+                   UI.Dialogue(Sub() Forms.Editeur.EnregistrerToolStripMenuItem.PerformClick(), Fichier(rtf))
+                   Dim relu As New RichTextBox
+                   relu.LoadFile(rtf)
+                   Assert.Equal(r.Text, relu.Text.TrimEnd())
+                   relu.Select(1, 1)
+                   Assert.Equal(Color.Green.ToArgb(), relu.SelectionColor.ToArgb())
+                   Assert.False(r.Modified)
+                   r.Clear()
+               End Sub)
+    End Sub
+End Class
+
+''' <summary>Menu Edition : annuler, presse-papiers, tout sélectionner.</summary>
+Public Class EditionTests
+    <Fact>
+    Public Sub AnnulerPuisRetablir()
+        UI.Run(Sub()
+                   Dim r = Forms.Editeur.RichTextBox1
+                   r.Clear()
+                   r.SelectedText = "abc"
+                   Forms.Editeur.AnnulerToolStripMenuItem.PerformClick()
+                   Assert.Equal("", r.Text)
+                   Forms.Editeur.RétablirToolStripMenuItem.PerformClick()
+                   Assert.Equal("abc", r.Text)
+                   r.Clear()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CouperCopierCollerSelectionnerTout()
+        UI.Run(Sub()
+                   Dim e = Forms.Editeur, r = Forms.Editeur.RichTextBox1
+                   r.Text = "un deux"
+                   e.SélectionnertoutToolStripMenuItem.PerformClick()
+                   Assert.Equal("un deux", r.SelectedText)
+                   r.Select(0, 3)
+                   e.CouperToolStripMenuItem.PerformClick()
+                   Assert.Equal("deux", r.Text)
+                   r.Select(4, 0)
+                   e.CollerToolStripMenuItem.PerformClick()
+                   Assert.Equal("deuxun ", r.Text.Replace(vbLf, ""))
+                   r.Select(0, 4)
+                   e.CopierToolStripMenuItem.PerformClick()
+                   r.Select(r.TextLength, 0)
+                   e.CollerToolStripMenuItem.PerformClick()
+                   Assert.Equal("deuxun deux", r.Text.Replace(vbLf, ""))
+                   r.Clear()
+               End Sub)
+    End Sub
+End Class
+
+''' <summary>Rechercher (Chercher) et Remplacer (ChercherRemplacerDG).</summary>
+Public Class ChercherTests
+    <Fact>
+    Public Sub ChercherVersLeBasVersLeHautCasseMotEntier()
+        UI.Run(Sub()
+                   Dim r = Forms.Editeur.RichTextBox1
+                   r.Text = "Le chat et le lechat et le chat ici"
+                   r.Select(3, 0)
+                   Forms.Editeur.ChercherToolStripMenuItem.PerformClick()
+                   Dim c = Forms.Chercher
+                   c.txtSearchWord.Text = "le"
+                   c.bttnFindNext.PerformClick()
+                   Assert.Equal(11, r.SelectionStart)
+                   c.bttnFindNext.PerformClick()
+                   Assert.Equal(14, r.SelectionStart)
+                   c.RBHaut.Checked = True
+                   c.bttnFindNext.PerformClick()
+                   Assert.Equal(11, r.SelectionStart)
+                   c.chkCase.Checked = True : c.txtSearchWord.Text = "Le"
+                   c.bttnFindNext.PerformClick()
+                   Assert.Equal(0, r.SelectionStart)
+                   c.RBBas.Checked = True : c.chkCase.Checked = False : c.chkWord.Checked = True : c.txtSearchWord.Text = "chat"
+                   c.bttnFindNext.PerformClick()
+                   Assert.Equal(3, r.SelectionStart)
+                   c.bttnFindNext.PerformClick()
+                   Assert.Equal(27, r.SelectionStart)
+                   Assert.Contains("Il n'y a plus de correspondance", UI.Dialogue(Sub() c.bttnFindNext.PerformClick()))
+                   c.OK_Button.PerformClick()
+                   r.Clear()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RemplacerLaSelectionEtTout()
+        UI.Run(Sub()
+                   Dim r = Forms.Editeur.RichTextBox1
+                   r.Text = "le chat le chat le"
+                   Forms.Editeur.RemplacerToolStripMenuItem.PerformClick()
+                   Dim c = Forms.ChercherRemplacerDG
+                   c.txtSearchWord.Text = "chat" : c.txtSearchReplace.Text = "chats"
+                   r.Select(0, 0)
+                   c.bttnFindNext.PerformClick()
+                   c.bttnReplace.PerformClick()
+                   Assert.Equal("le chats le chat le", r.Text)
+                   r.Select(r.TextLength, 0)
+                   c.RBHaut.Checked = True
+                   c.bttnReplaceAll.PerformClick()
+                   Assert.Equal("le chatss le chats le", r.Text)
+                   c.RBBas.Checked = True : c.txtSearchWord.Text = "le" : c.txtSearchReplace.Text = "les"
+                   r.Select(0, 0)
+                   c.bttnReplaceAll.PerformClick()
+                   Assert.Equal("les chatss les chats les", r.Text)
+                   Assert.Contains("Il n'y a plus de correspondance", UI.Dialogue(Sub() c.bttnFindNext.PerformClick()))
+                   c.OK_Button.PerformClick()
+                   r.Clear()
+               End Sub)
+    End Sub
+End Class
+
+''' <summary>Barre d'outils de mise en forme.</summary>
+Public Class BarreOutilsTests
+    <Fact>
+    Public Sub CouleurDePoliceEtSurlignage()
+        UI.Run(Sub()
+                   Dim e = Forms.Editeur, r = Forms.Editeur.RichTextBox1
+                   r.Text = "un deux"
+                   r.Select(0, 2)
+                   UI.Dialogue(Sub() e.ChangeFontColorButton1.PerformClick(), Couleur(Color.Red))
+                   r.Select(0, 1)
+                   Assert.Equal(Color.Red.ToArgb(), r.SelectionColor.ToArgb())
+                   r.Select(3, 4)
+                   e.ChangeHighliterColorButton1.PerformClick()
+                   r.Select(4, 1)
+                   Assert.Equal(Color.Yellow.ToArgb(), r.SelectionBackColor.ToArgb())
+                   UI.Dialogue(Sub() e.ChangerCouleurSurlignage1.PerformClick(), Couleur(Color.Blue))
+                   r.Select(0, 2)
+                   e.ChangeHighliterColorButton1.PerformClick()
+                   r.Select(1, 1)
+                   Assert.Equal(Color.Blue.ToArgb(), r.SelectionBackColor.ToArgb())
+                   r.Clear()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AlignementEtRetrait()
+        UI.Run(Sub()
+                   Dim e = Forms.Editeur, r = Forms.Editeur.RichTextBox1
+                   r.Text = "ligne"
+                   e.AlignCenterButton1.PerformClick()
+                   Assert.Equal(HorizontalAlignment.Center, r.SelectionAlignment)
+                   e.AlignRightButton1.PerformClick()
+                   Assert.Equal(HorizontalAlignment.Right, r.SelectionAlignment)
+                   e.alignLeftButton1.PerformClick()
+                   Assert.Equal(HorizontalAlignment.Left, r.SelectionAlignment)
+                   ' Mono's RichTextBox ignores SelectionIndent: the steps are read on the editor's counter.
+                   Dim retrait = Function() GetType(Editeur).GetField("indentation", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(e)
+                   e.IndenteButton1.PerformClick() : e.IndenteButton1.PerformClick()
+                   Assert.Equal(30, retrait())
+                   e.NonIndenteButton1.PerformClick()
+                   Assert.Equal(15, retrait())
+                   e.NonIndenteButton1.PerformClick() : e.NonIndenteButton1.PerformClick()
+                   Assert.Equal(0, retrait())
+                   r.Clear()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub InsererUneImage()
+        UI.Run(Sub()
+                   Dim r = Forms.Editeur.RichTextBox1
+                   Dim png = Path.Combine(Path.GetTempPath(), "image.png")
+                   Using b As New Bitmap(8, 8)
+                       b.Save(png, Imaging.ImageFormat.Png)
+                   End Using
+                   Clipboard.Clear()
+                   UI.Dialogue(Sub() Forms.Editeur.BoutonOuvrirImage.PerformClick(), Fichier(png))
+                   ' Mono's RichTextBox cannot paste a picture (CanPaste(Bitmap) is False): it stays in the clipboard.
+                   Assert.True(Clipboard.ContainsImage())
+                   r.Clear()
+               End Sub)
+    End Sub
+End Class
