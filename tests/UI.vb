@@ -49,13 +49,17 @@ Friend Module UI
     ''' <summary>
     ''' Starts the editor as the program does. Its Load opens the first command-line argument as
     ''' RTF; under a test runner that is the runner's own argument, so that last step may throw,
-    ''' after everything else in Load has run.
+    ''' after everything else in Load has run. Mono hands that exception to Application.ThreadException
+    ''' and, with no handler, ends the message loop: a handler ignores it while the editor starts.
     ''' </summary>
     Private Sub Demarrer()
+        Dim ignorer As ThreadExceptionEventHandler = Sub(s, e) Return
+        AddHandler Application.ThreadException, ignorer
         Try
             Forms.Editeur.Show()
         Catch
         End Try
+        RemoveHandler Application.ThreadException, ignorer
         Forms.Editeur.RichTextBox1.Clear()
     End Sub
 
