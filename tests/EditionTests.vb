@@ -74,7 +74,7 @@ Public Class EditionTests
     Public Sub AnnulerPuisRetablir()
         UI.Run(Sub()
                    Dim r = Forms.Editeur.RichTextBox1
-                   r.Clear()
+                   r.Clear() : r.ClearUndo()
                    r.SelectedText = "abc"
                    Forms.Editeur.AnnulerToolStripMenuItem.PerformClick()
                    Assert.Equal("", r.Text)
