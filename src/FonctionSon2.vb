@@ -276,8 +276,7 @@ Module FonctionSon2
         ' Silent letters are coloured last. Where they overlap a cluster, their colour overwrites
         ' the cluster's.
         If phoneme2.CheckBoxMuette.Checked = True Then
-            ' The colour comes from phoneme, not phoneme2.
-            traitementMuette(phoneme.CouleurMuette.BackColor)
+            traitementMuette(phoneme2.CouleurMuette.BackColor)
         End If
         SyllabeCF = foc
         ' When SyllabeCF is 1, the caret moves to the end of the text with nothing selected.
