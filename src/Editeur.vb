@@ -269,6 +269,7 @@ Public Class Editeur
         Ligne3Defaut = Color.LimeGreen
         EspacementLigne = 30
         EspacementMot = 1
+        Espace = ""
         RichTextBox1.Font = New Font("Arial", 14, FontStyle.Regular)
         Voix = "Microsoft Hortense Desktop"
         vitesseLecture = 0

@@ -229,3 +229,39 @@ Public Class BarreOutilsTests
                End Sub)
     End Sub
 End Class
+
+''' <summary>Frappe au clavier dans l'éditeur.</summary>
+Public Class FrappeTests
+    ''' <summary>Tape le texte touche par touche : WM_KEYDOWN, WM_CHAR, WM_KEYUP, comme le clavier.</summary>
+    Friend Shared Sub Taper(ByVal texte As String)
+        Dim r = Forms.Editeur.RichTextBox1
+        Dim wp = GetType(RichTextBox).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
+        For Each c In texte
+            Dim k = CType(If(c = " "c, Keys.Space, AscW(Char.ToUpper(c))), IntPtr)
+            wp.Invoke(r, {Message.Create(r.Handle, &H100, k, IntPtr.Zero)})
+            wp.Invoke(r, {Message.Create(r.Handle, &H102, CType(AscW(c), IntPtr), IntPtr.Zero)})
+            wp.Invoke(r, {Message.Create(r.Handle, &H101, k, IntPtr.Zero)})
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub EspacementMotAjouteSesEspaces()
+        UI.Run(Sub()
+                   Dim r = Forms.Editeur.RichTextBox1
+                   r.Clear()
+                   EspacementMot = 3
+                   Forms.Editeur.sauvegarderPreferences()
+                   PreferenceTests.Relire()
+                   Taper("le chat")
+                   Assert.Equal("le   chat", r.Text)
+                   UI.Dialogue(Sub() Forms.Editeur.PréférencesToolStripMenuItem.PerformClick(), Sub(f)
+                                                                                                    CType(f, Preference).ParametreDefaut.PerformClick()
+                                                                                                    CType(f, Preference).OK_Button.PerformClick()
+                                                                                                End Sub)
+                   Taper(" dort")
+                   Assert.Equal("le   chat dort", r.Text)
+                   File.Delete(Path.Combine(applicationPath, "Preferences.dat"))
+                   r.Clear()
+               End Sub)
+    End Sub
+End Class

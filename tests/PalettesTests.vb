@@ -3,7 +3,7 @@ Imports System.Reflection
 ''' <summary>Personnaliser > Préférences.</summary>
 Public Class PreferenceTests
     ''' <summary>Remet les valeurs par défaut, puis relit Preferences.dat comme au démarrage.</summary>
-    Private Shared Sub Relire()
+    Friend Shared Sub Relire()
         Forms.Editeur.parametreParDefaut()
         GetType(Editeur).GetMethod("lecturePreferences", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Forms.Editeur, {Path.Combine(applicationPath, "Preferences.dat")})
     End Sub
