@@ -32,6 +32,12 @@ Friend Module UI
                 fil.IsBackground = True
                 fil.Start()
                 pret.WaitOne()
+                ' The UI thread ends its loop before the runner exits; Mono hangs when it has to
+                ' abort a thread that is inside X11.
+                AddHandler AppDomain.CurrentDomain.ProcessExit, Sub()
+                                                                    hote.BeginInvoke(New MethodInvoker(AddressOf Application.ExitThread))
+                                                                    fil.Join(5000)
+                                                                End Sub
                 Run(AddressOf Demarrer)
             End If
         End SyncLock
