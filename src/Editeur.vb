@@ -1007,6 +1007,42 @@ Public Class Editeur
         End Try
 
     End Sub
+    Private Sub ImporterDepuisWordToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ImporterDepuisWordToolStripMenuItem.Click
+        ' on copie le contenu du document actif de word (word doit être lancé)
+
+        Dim vInstance As Microsoft.Office.Interop.Word.Application
+        Dim monClipboardObject As Object
+        monClipboardObject = Clipboard.GetDataObject()
+
+        Try
+            vInstance = Marshal.GetActiveObject("Word.Application")
+            'on sélectionne tout le document de word et on le copie
+            vInstance.Selection.WholeStory()
+            vInstance.Selection.Copy()
+
+            'on colle dans richtextbox1
+            SuspendreEchoCar = True
+            RichTextBox1.Paste()
+            SuspendreEchoCar = False
+
+        Catch erreur As Exception
+            MsgBox("Word n'est pas prêt :" + vbCrLf + "Attendez que Word s'ouvre et recliquez sur le bouton 'Importer depuis Word'")
+        End Try
+
+        'on remet le contenu du clipboard
+        Try
+            Clipboard.SetDataObject(monClipboardObject)
+            RichTextBox1.Focus()
+            vInstance = Nothing
+            GC.Collect()
+            GC.WaitForPendingFinalizers()
+            GC.Collect()
+            GC.WaitForPendingFinalizers()
+        Catch erreur As Exception
+        End Try
+
+    End Sub
+
     Private Sub ExporterVersOpenOfficeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExporterVersOpenOfficeToolStripMenuItem.Click
         'copie le contenu de RichTextBox1 dans Writer de Open-office
 

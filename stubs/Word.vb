@@ -10,5 +10,7 @@ Namespace Microsoft.Office.Interop.Word
     End Interface
     Public Interface Selection
         Sub Paste()
+        Sub WholeStory()
+        Sub Copy()
     End Interface
 End Namespace
