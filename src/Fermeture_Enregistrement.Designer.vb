@@ -56,7 +56,7 @@ Partial Class Fermeture_Enregistrement
         Me.AcceptButton = Me.Oui_Button
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(360, 108)
+        Me.ClientSize = New System.Drawing.Size(360, 120)
         Me.ControlBox = False
         Me.Controls.Add(Me.Non_Button)
         Me.Controls.Add(Me.Oui_Button)

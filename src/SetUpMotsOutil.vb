@@ -4,6 +4,8 @@ Public Class SetUpMotsOutil
 
     Private Sub SetUpMotsOutil_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TextBoxMots.Lines = liste_outils.ToArray()
+        ' A caret at the start rather than the whole list selected, which the first key would replace.
+        TextBoxMots.Select(0, 0)
     End Sub
 
     ''' <summary>

@@ -14,6 +14,12 @@ Public Class DialoguesTests
         Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Tous(x)))
     End Function
 
+    ''' <summary>Mono's file dialog: types the full path as the file name and clicks its button.</summary>
+    Private Sub Choisir(ByVal d As Form, ByVal fichier As String, ByVal texte As String)
+        Tous(d).OfType(Of ComboBox)().First(Function(c) c.Text = "").Text = fichier
+        Bouton(d, texte).PerformClick()
+    End Sub
+
     <Fact>
     Public Sub AProposMontreTitreVersionEtDescription()
         UI.Run(Sub()
@@ -40,11 +46,7 @@ Public Class DialoguesTests
                    Assert.Contains("enregistrer", vu)
                    Assert.Null(sauvegarde)
                    Assert.True(boite.Modified)
-                   UI.Dialogue(fermer, Sub(f) UI.Dialogue(Sub() Bouton(f, "Oui").PerformClick(),
-                                                          Sub(d)
-                                                              Tous(d).OfType(Of ComboBox)().First(Function(c) c.Text = "").Text = fichier
-                                                              Bouton(d, "Save").PerformClick()
-                                                          End Sub))
+                   UI.Dialogue(fermer, Sub(f) UI.Dialogue(Sub() Bouton(f, "Oui").PerformClick(), Sub(d) Choisir(d, fichier, "Save")))
                    Assert.False(boite.Modified)
                    Assert.Contains("texte", File.ReadAllText(fichier))
                    File.Delete(fichier)
@@ -132,26 +134,27 @@ Public Class DialoguesTests
                End Sub)
     End Sub
 
-    ''' <summary>An .odt and a .docx give their paragraphs, one a line, tabs, breaks and spaces kept.</summary>
+    ''' <summary>Ouvrir of an .odt and of a .docx: their paragraphs, one a line, tabs, breaks and spaces kept.</summary>
     <Fact>
-    Public Sub OdtEtDocxDonnentLeursParagraphes()
-        Dim ecrire = Sub(fichier As String, entree As String, xml As String)
-                         File.Delete(fichier)
-                         Using zip As New ZipArchive(File.Create(fichier), ZipArchiveMode.Create)
-                             Using w As New StreamWriter(zip.CreateEntry(entree).Open())
-                                 w.Write(xml)
-                             End Using
-                         End Using
-                     End Sub
-        Dim odt = Path.Combine(Path.GetTempPath(), "essai.odt")
-        Dim docx = Path.Combine(Path.GetTempPath(), "essai.docx")
-        ecrire(odt, "content.xml", "<office:document-content xmlns:office='urn:oasis:names:tc:opendocument:xmlns:office:1.0' xmlns:text='urn:oasis:names:tc:opendocument:xmlns:text:1.0'><office:body><office:text>" &
-               "<text:h>Titre</text:h><text:p>un<text:tab/>deux<text:line-break/>trois<text:s text:c='2'/>x</text:p><text:list><text:list-item><text:p><text:span>fin</text:span></text:p></text:list-item></text:list></office:text></office:body></office:document-content>")
-        ecrire(docx, "word/document.xml", "<w:document xmlns:w='http://schemas.openxmlformats.org/wordprocessingml/2006/main'><w:body>" &
-               "<w:p><w:pPr><w:tabs><w:tab w:val='left' w:pos='720'/></w:tabs></w:pPr><w:r><w:t>un</w:t><w:tab/><w:t>deux</w:t><w:br/><w:t xml:space='preserve'>trois  x</w:t></w:r></w:p><w:p><w:r><w:t>fin</w:t></w:r></w:p></w:body></w:document>")
-        Assert.Equal("Titre" & vbLf & "un" & vbTab & "deux" & vbLf & "trois  x" & vbLf & "fin", New OdtToText(odt).ExtractText())
-        Assert.Equal("un" & vbTab & "deux" & vbLf & "trois  x" & vbLf & "fin", New DocxToText(docx).ExtractText())
-        File.Delete(odt)
-        File.Delete(docx)
+    Public Sub OuvrirOdtEtDocxDonneLeursParagraphes()
+        UI.Run(Sub()
+                   Dim ouvrir = Function(fichier As String, entree As String, xml As String) As String
+                                    Using zip As New ZipArchive(File.Create(fichier), ZipArchiveMode.Create)
+                                        Using w As New StreamWriter(zip.CreateEntry(entree).Open())
+                                            w.Write(xml)
+                                        End Using
+                                    End Using
+                                    UI.Dialogue(Sub() Forms.Editeur.OuvrirToolStripMenuItem.PerformClick(), Sub(d) Choisir(d, fichier, "Open"))
+                                    File.Delete(fichier)
+                                    Return Forms.Editeur.RichTextBox1.Text
+                                End Function
+                   Assert.Equal("Titre" & vbLf & "un" & vbTab & "deux" & vbLf & "trois  x" & vbLf & "fin",
+                                ouvrir(Path.Combine(Path.GetTempPath(), "essai.odt"), "content.xml", "<office:document-content xmlns:office='urn:oasis:names:tc:opendocument:xmlns:office:1.0' xmlns:text='urn:oasis:names:tc:opendocument:xmlns:text:1.0'><office:body><office:text>" &
+                                "<text:h>Titre</text:h><text:p>un<text:tab/>deux<text:line-break/>trois<text:s text:c='2'/>x</text:p><text:list><text:list-item><text:p><text:span>fin</text:span></text:p></text:list-item></text:list></office:text></office:body></office:document-content>"))
+                   Assert.Equal("un" & vbTab & "deux" & vbLf & "trois  x" & vbLf & "fin",
+                                ouvrir(Path.Combine(Path.GetTempPath(), "essai.docx"), "word/document.xml", "<w:document xmlns:w='http://schemas.openxmlformats.org/wordprocessingml/2006/main'><w:body>" &
+                                "<w:p><w:pPr><w:tabs><w:tab w:val='left' w:pos='720'/></w:tabs></w:pPr><w:r><w:t>un</w:t><w:tab/><w:t>deux</w:t><w:br/><w:t xml:space='preserve'>trois  x</w:t></w:r></w:p><w:p><w:r><w:t>fin</w:t></w:r></w:p></w:body></w:document>"))
+                   Forms.Editeur.RichTextBox1.Clear()
+               End Sub)
     End Sub
 End Class
