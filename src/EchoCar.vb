@@ -14,6 +14,7 @@ Module EchoCar
             speaker2.Volume = 100
             speaker2.Rate = 0
             Try
+                speaker2.SelectVoice(Voixcar)
                 speaker2.SetOutputToDefaultAudioDevice()
             Catch ex As Exception
                 MsgBox("La voix " & Voixcar & " n'est pas installée", MsgBoxStyle.Critical, "Voix de synthèse manquante")

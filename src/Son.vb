@@ -166,7 +166,8 @@ Public Class Son
             speaker.SelectVoice(Voix)
         Catch ex As Exception
             MsgBox("La voix " & Voix & " n'est pas installée", MsgBoxStyle.Critical, "Voix de synthèse manquante")
-            Exit Sub
+            ' Editeur's load and BoutonEchoMot hide the sound buttons when this throws.
+            Throw
         End Try
 
         Try
