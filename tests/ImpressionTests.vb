@@ -112,7 +112,7 @@ Public Class ImpressionTests
                                                nouveau = Directory.GetFiles(dossier, "*.pdf").Except(avant).FirstOrDefault()
                                                Return nouveau IsNot Nothing AndAlso Lancer("lpstat", "-o").Trim() = ""
                                            End Function, 60000))
-                   Dim pdf = Lancer("pdftotext", """" & nouveau & """ -")
+                   Dim pdf = Lancer("/usr/bin/pdftotext", """" & nouveau & """ -")
                    File.Delete(nouveau)
                    Assert.True(pdf.Count(Function(c) c = ChrW(12)) > 1)
                    Dim lus = Regex.Split(pdf.Trim(), "\s+")
