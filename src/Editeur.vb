@@ -355,7 +355,7 @@ Public Class Editeur
 
     End Sub
 
-    Private Class PreferencesBinder
+    Friend Class PreferencesBinder
         Inherits SerializationBinder
 
         ' n'autorise que les types attendus dans le fichier de préférences

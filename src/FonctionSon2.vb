@@ -19,7 +19,7 @@ Module FonctionSon2
     ''' Builds Mots and placeMots from the editor text. Every traitement routine reads both, so this
     ''' must run before any of them.
     ''' </summary>
-    Private Sub preTraitement()
+    Friend Sub preTraitement()
         Dim e() As String = {" ", ".", "?", ",", ":", "!", "-", "'", "’"}
         texte = Editeur.RichTextBox1.Text
         texte = texte.ToLower()
