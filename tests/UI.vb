@@ -35,7 +35,11 @@ Friend Module UI
                 ' The UI thread ends its loop before the runner exits; Mono hangs when it has to
                 ' abort a thread that is inside X11.
                 AddHandler AppDomain.CurrentDomain.ProcessExit, Sub()
-                                                                    hote.BeginInvoke(New MethodInvoker(AddressOf Application.ExitThread))
+                                                                    hote.BeginInvoke(New MethodInvoker(Sub()
+                                                                                                           ' No closing prompt for what the tests typed.
+                                                                                                           Forms.Editeur.RichTextBox1.Modified = False
+                                                                                                           Application.ExitThread()
+                                                                                                       End Sub))
                                                                     fil.Join(5000)
                                                                 End Sub
                 Run(AddressOf Demarrer)
