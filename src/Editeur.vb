@@ -750,11 +750,12 @@ Public Class Editeur
             SuspendreEchoCar = False
 
 
+        Else
+            Exit Sub
         End If
 
-        ' This block is outside the If, so it also runs when the dialog is cancelled. The whole
-        ' text is then reset to the default font. The size is rounded to whole points: CInt(14.25)
-        ' = 14, CInt(14.5) = 14, CInt(15.5) = 16 (half to even).
+        ' The text just opened is reset to the default font. The size is rounded to whole points:
+        ' CInt(14.25) = 14, CInt(14.5) = 14, CInt(15.5) = 16 (half to even).
         RichTextBox1.SelectAll()
         MiseEnForme.SetSelectionFont(PoliceDefaut)
         MiseEnForme.SetSelectionSize(CInt(TaillePDefaut))

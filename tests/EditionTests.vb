@@ -38,13 +38,21 @@ Public Class FichierTests
                    Dim r = Forms.Editeur.RichTextBox1
                    Dim txt = Path.Combine(Path.GetTempPath(), "ouvrir.txt"), rtf = Path.ChangeExtension(txt, ".rtf")
                    File.WriteAllText(txt, "texte simple")
-                   r.Text = "riche" : r.SelectAll() : r.SelectionColor = Color.Red : r.SaveFile(rtf)
+                   Dim courier As New Font("Courier New", 20)
+                   r.Text = "riche" : r.SelectAll() : r.SelectionColor = Color.Red : r.SelectionFont = courier : r.SaveFile(rtf)
                    UI.Dialogue(Sub() Forms.Editeur.OuvrirToolStripMenuItem.PerformClick(), Fichier(txt))
                    Assert.Equal("texte simple", r.Text)
                    UI.Dialogue(Sub() Forms.Editeur.Ouvrir1.PerformClick(), Fichier(rtf))
                    Assert.Equal("riche", r.Text.TrimEnd())
                    r.Select(1, 1)
                    Assert.Equal(Color.Red.ToArgb(), r.SelectionColor.ToArgb())
+                   Assert.Equal(New Font(PoliceDefaut, 14).Name, r.SelectionFont.Name)
+                   Assert.Equal(14.0F, r.SelectionFont.Size)
+                   ' Annuler laisse le texte tel qu'il est.
+                   r.SelectAll() : r.SelectionFont = courier : r.Select(0, 0)
+                   UI.Dialogue(Sub() Forms.Editeur.Ouvrir1.PerformClick())
+                   r.Select(1, 1)
+                   Assert.Equal(20.0F, r.SelectionFont.Size)
                    r.Clear()
                End Sub)
     End Sub
