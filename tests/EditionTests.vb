@@ -58,6 +58,24 @@ Public Class FichierTests
     End Sub
 
     <Fact>
+    Public Sub FichierDeLaLigneDeCommandeOuvertAuDemarrage()
+        UI.Run(Sub()
+                   Dim rtf = Path.Combine(Path.GetTempPath(), "commande.rtf"), vert = Color.FromArgb(1, 200, 3).ToArgb()
+                   File.WriteAllText(rtf, "{\rtf1{\colortbl;\red1\green200\blue3;}\cf1\fs144 MMMM\par}")
+                   Dim exe = Path.Combine(applicationPath, "DordeRo.exe")
+                   ' Le texte vert du fichier paraît à l'écran, dans la fenêtre du programme lancé avec lui.
+                   Using programme = Process.Start("mono", """" & exe & """ """ & rtf & """"), ecran As New Bitmap(800, 400), g = Graphics.FromImage(ecran)
+                       Dim vu = UI.Attendre(Function()
+                                                g.CopyFromScreen(0, 0, 0, 0, ecran.Size)
+                                                Return Enumerable.Range(0, 80000).Any(Function(i) ecran.GetPixel((i Mod 400) * 2, (i \ 400) * 2).ToArgb() = vert)
+                                            End Function, 30000)
+                       programme.Kill()
+                       Assert.True(vu)
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EnregistrerEcritUnRtfQuiSeRouvre()
         UI.Run(Sub()
                    Dim r = Forms.Editeur.RichTextBox1
@@ -194,6 +212,25 @@ Public Class BarreOutilsTests
                    e.ChangeHighliterColorButton1.PerformClick()
                    r.Select(1, 1)
                    Assert.Equal(Color.Blue.ToArgb(), r.SelectionBackColor.ToArgb())
+                   r.Clear()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub GrasMetEtOte()
+        UI.Run(Sub()
+                   Dim e = Forms.Editeur, r = Forms.Editeur.RichTextBox1
+                   r.Text = "un deux"
+                   r.Select(3, 4)
+                   e.BoldButton1.PerformClick()
+                   r.Select(4, 1)
+                   Assert.True(r.SelectionFont.Bold)
+                   r.Select(1, 1)
+                   Assert.False(r.SelectionFont.Bold)
+                   r.Select(3, 4)
+                   e.BoldButton1.PerformClick()
+                   r.Select(4, 1)
+                   Assert.False(r.SelectionFont.Bold)
                    r.Clear()
                End Sub)
     End Sub

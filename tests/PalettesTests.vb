@@ -113,6 +113,27 @@ Public Class PaletteTests
                    r.Clear()
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub PaletteSonsDixAuPlusSerie1PuisSerie2()
+        UI.Run(Sub()
+                   Dim s1 = Forms.Phoneme, sons = s1.GroupBoxSons.Controls.OfType(Of CheckBox)()
+                   s1.CheckBoxA.Checked = True : s1.CheckBoxZ.Checked = True : s1.Surligne.Checked = True
+                   Forms.Phoneme2.CheckBoxBR.Checked = True
+                   Forms.Editeur.PaletteSonsToolStripMenuItem.PerformClick()
+                   Dim p = Forms.PaletteSon
+                   Assert.Equal({"[a] a", "[z] s, z", "br"}, {p.Son1.Text, p.Son2.Text, p.Son3.Text})
+                   Assert.Equal(s1.CouleurZ.BackColor, p.Son2.BackColor)
+                   Assert.Equal(1, p.ToolStripComboBox1.SelectedIndex)
+                   p.Close()
+                   For Each c In sons : c.Checked = True : Next
+                   Forms.Editeur.PaletteSonsToolStripMenuItem.PerformClick()
+                   Assert.Equal("[g] c, g, gu", Forms.PaletteSon.Son10.Text)
+                   Forms.PaletteSon.Close()
+                   For Each c In sons : c.Checked = False : Next
+                   s1.col.Checked = True : Forms.Phoneme2.CheckBoxBR.Checked = False
+               End Sub)
+    End Sub
 End Class
 
 ''' <summary>Colorier sons > Sons : série2 (Phoneme2 et traitementPhonemes2).</summary>
