@@ -27,6 +27,7 @@ Public Class Phoneme2
     ''' </summary>
     Private Sub CouleurMuette_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CouleurMuette.Click
         Dim Cpa As New ColorDialog
+        Cpa.Color = CouleurMuette.BackColor
 
         Cpa.ShowDialog()
         CouleurMuette.BackColor = Cpa.Color
@@ -255,6 +256,7 @@ Public Class Phoneme2
     Private Sub CouleurBR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CouleurBR.Click
 
         Dim Cpa As New ColorDialog
+        Cpa.Color = CouleurBR.BackColor
 
         Cpa.ShowDialog()
         CouleurBR.BackColor = Cpa.Color
@@ -264,6 +266,7 @@ Public Class Phoneme2
 
     Private Sub CouleurCR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CouleurCR.Click
         Dim Cpa As New ColorDialog
+        Cpa.Color = CouleurCR.BackColor
 
         Cpa.ShowDialog()
         CouleurCR.BackColor = Cpa.Color
@@ -272,6 +275,7 @@ Public Class Phoneme2
 
     Private Sub CouleurDR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CouleurDR.Click
         Dim Cpa As New ColorDialog
+        Cpa.Color = CouleurDR.BackColor
 
         Cpa.ShowDialog()
 
@@ -281,6 +285,7 @@ Public Class Phoneme2
 
     Private Sub CouleurFR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CouleurFR.Click
         Dim Cpa As New ColorDialog
+        Cpa.Color = CouleurFR.BackColor
 
         Cpa.ShowDialog()
         CouleurFR.BackColor = Cpa.Color
@@ -289,6 +294,7 @@ Public Class Phoneme2
 
     Private Sub CouleurGR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CouleurGR.Click
         Dim Cpa As New ColorDialog
+        Cpa.Color = CouleurGR.BackColor
 
         Cpa.ShowDialog()
         CouleurGR.BackColor = Cpa.Color
@@ -298,6 +304,7 @@ Public Class Phoneme2
     Private Sub CouleurPR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CouleurPR.Click
 
         Dim Cpa As New ColorDialog
+        Cpa.Color = CouleurPR.BackColor
 
         Cpa.ShowDialog()
         CouleurPR.BackColor = Cpa.Color
@@ -306,12 +313,14 @@ Public Class Phoneme2
 
     Private Sub CouleurTR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CouleurTR.Click
         Dim Cpa As New ColorDialog
+        Cpa.Color = CouleurTR.BackColor
         Cpa.ShowDialog()
         CouleurTR.BackColor = Cpa.Color
     End Sub
 
     Private Sub CouleurVR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CouleurVR.Click
         Dim Cpa As New ColorDialog
+        Cpa.Color = CouleurVR.BackColor
         Cpa.ShowDialog()
         CouleurVR.BackColor = Cpa.Color
 
@@ -320,36 +329,42 @@ Public Class Phoneme2
 
     Private Sub CouleurBL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CouleurBL.Click
         Dim Cpa As New ColorDialog
+        Cpa.Color = CouleurBL.BackColor
         Cpa.ShowDialog()
         CouleurBL.BackColor = Cpa.Color
     End Sub
 
     Private Sub CouleurCL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CouleurCL.Click
         Dim Cpa As New ColorDialog
+        Cpa.Color = CouleurCL.BackColor
         Cpa.ShowDialog()
         CouleurCL.BackColor = Cpa.Color
     End Sub
 
     Private Sub CouleurFL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CouleurFL.Click
         Dim Cpa As New ColorDialog
+        Cpa.Color = CouleurFL.BackColor
         Cpa.ShowDialog()
         CouleurFL.BackColor = Cpa.Color
     End Sub
 
     Private Sub CouleurGL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CouleurGL.Click
         Dim Cpa As New ColorDialog
+        Cpa.Color = CouleurGL.BackColor
         Cpa.ShowDialog()
         CouleurGL.BackColor = Cpa.Color
     End Sub
 
     Private Sub CouleurPL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CouleurPL.Click
         Dim Cpa As New ColorDialog
+        Cpa.Color = CouleurPL.BackColor
         Cpa.ShowDialog()
         CouleurPL.BackColor = Cpa.Color
     End Sub
 
     Private Sub CouleurTL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CouleurTL.Click
         Dim Cpa As New ColorDialog
+        Cpa.Color = CouleurTL.BackColor
         Cpa.ShowDialog()
         CouleurTL.BackColor = Cpa.Color
     End Sub

@@ -59,6 +59,7 @@ Public Class Preference
 
     Private Sub CouleurSyllabe1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CouleurSyllabe1.Click
         Dim cd As New ColorDialog
+        cd.Color = CouleurSyllabe1.BackColor
         cd.ShowDialog()
 
         CouleurSyllabe1.BackColor = cd.Color
@@ -66,6 +67,7 @@ Public Class Preference
 
     Private Sub CouleurSyllabe2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CouleurSyllabe2.Click
         Dim cd As New ColorDialog
+        cd.Color = CouleurSyllabe2.BackColor
         cd.ShowDialog()
 
         CouleurSyllabe2.BackColor = cd.Color
@@ -73,6 +75,7 @@ Public Class Preference
 
     Private Sub CouleurMuettes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CouleurMuettes.Click
         Dim cd As New ColorDialog
+        cd.Color = CouleurMuettes.BackColor
         cd.ShowDialog()
 
         CouleurMuettes.BackColor = cd.Color
@@ -109,6 +112,7 @@ Public Class Preference
 
     Private Sub CouleurLigne1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CouleurLigne1.Click
         Dim cd As New ColorDialog
+        cd.Color = CouleurLigne1.BackColor
         cd.ShowDialog()
 
         CouleurLigne1.BackColor = cd.Color
@@ -116,6 +120,7 @@ Public Class Preference
 
     Private Sub CouleurLigne2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CouleurLigne2.Click
         Dim cd As New ColorDialog
+        cd.Color = CouleurLigne2.BackColor
         cd.ShowDialog()
 
         CouleurLigne2.BackColor = cd.Color
@@ -123,6 +128,7 @@ Public Class Preference
 
     Private Sub CouleurLigne3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CouleurLigne3.Click
         Dim cd As New ColorDialog
+        cd.Color = CouleurLigne3.BackColor
         cd.ShowDialog()
 
         CouleurLigne3.BackColor = cd.Color

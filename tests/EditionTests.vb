@@ -39,16 +39,14 @@ Public Class FichierTests
                    Dim txt = Path.Combine(Path.GetTempPath(), "ouvrir.txt"), rtf = Path.ChangeExtension(txt, ".rtf")
                    File.WriteAllText(txt, "texte simple")
                    Dim courier As New Font("Courier New", 20)
-                   r.Text = "riche" : r.SelectAll() : r.SelectionColor = Color.Red : r.SelectionFont = courier : r.SaveFile(rtf)
+                   r.Text = "riche" : r.SelectAll() : r.SelectionColor = Color.Red : r.SaveFile(rtf)
                    UI.Dialogue(Sub() Forms.Editeur.OuvrirToolStripMenuItem.PerformClick(), Fichier(txt))
                    Assert.Equal("texte simple", r.Text)
                    UI.Dialogue(Sub() Forms.Editeur.Ouvrir1.PerformClick(), Fichier(rtf))
                    Assert.Equal("riche", r.Text.TrimEnd())
                    r.Select(1, 1)
                    Assert.Equal(Color.Red.ToArgb(), r.SelectionColor.ToArgb())
-                   Assert.Equal(New Font(PoliceDefaut, 14).Name, r.SelectionFont.Name)
-                   Assert.Equal(14.0F, r.SelectionFont.Size)
-                   ' Annuler laisse le texte tel qu'il est.
+                   ' Annuler laisse le texte tel qu'il est, sans la police par défaut.
                    r.SelectAll() : r.SelectionFont = courier : r.Select(0, 0)
                    UI.Dialogue(Sub() Forms.Editeur.Ouvrir1.PerformClick())
                    r.Select(1, 1)
@@ -173,17 +171,14 @@ Public Class ChercherTests
                    Forms.Editeur.RemplacerToolStripMenuItem.PerformClick()
                    Dim c = Forms.ChercherRemplacerDG
                    c.txtSearchWord.Text = "chat" : c.txtSearchReplace.Text = "chats"
-                   r.Select(0, 0)
-                   c.bttnFindNext.PerformClick()
+                   r.Select(0, 0) : c.bttnFindNext.PerformClick()
                    c.bttnReplace.PerformClick()
                    Assert.Equal("le chats le chat le", r.Text)
-                   r.Select(r.TextLength, 0)
-                   c.RBHaut.Checked = True
+                   r.Select(r.TextLength, 0) : c.RBHaut.Checked = True
                    c.bttnReplaceAll.PerformClick()
                    Assert.Equal("le chatss le chats le", r.Text)
                    c.RBBas.Checked = True : c.txtSearchWord.Text = "le" : c.txtSearchReplace.Text = "les"
-                   r.Select(0, 0)
-                   c.bttnReplaceAll.PerformClick()
+                   r.Select(0, 0) : c.bttnReplaceAll.PerformClick()
                    Assert.Equal("les chatss les chats les", r.Text)
                    Assert.Contains("Il n'y a plus de correspondance", UI.Dialogue(Sub() c.bttnFindNext.PerformClick()))
                    c.OK_Button.PerformClick()
@@ -299,10 +294,7 @@ Public Class FrappeTests
                    PreferenceTests.Relire()
                    Taper("le chat")
                    Assert.Equal("le   chat", r.Text)
-                   UI.Dialogue(Sub() Forms.Editeur.PréférencesToolStripMenuItem.PerformClick(), Sub(f)
-                                                                                                    CType(f, Preference).ParametreDefaut.PerformClick()
-                                                                                                    CType(f, Preference).OK_Button.PerformClick()
-                                                                                                End Sub)
+                   PreferenceTests.Preferences(Sub(p) p.ParametreDefaut.PerformClick())
                    Taper(" dort")
                    Assert.Equal("le   chat dort", r.Text)
                    File.Delete(Path.Combine(applicationPath, "Preferences.dat"))

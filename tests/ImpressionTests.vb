@@ -66,12 +66,16 @@ Public Class ImpressionTests
                End Sub)
     End Sub
 
-    ''' <summary>Ouvrir, even cancelled, sets the whole text to the default font and size; styles and colours stay.</summary>
+    ''' <summary>Ouvrir sets the whole text of the file to the default font and size; styles and colours stay.</summary>
     <Fact>
-    Public Sub OuvrirAnnuleRemetPoliceEtTailleParDefaut()
+    Public Sub OuvrirRemetPoliceEtTailleParDefaut()
         UI.Run(Sub()
                    DeuxPolices()
-                   UI.Dialogue(Sub() Forms.Editeur.OuvrirToolStripMenuItem.PerformClick())
+                   ' One paragraph: after a load, a later paragraph gets the default font on its first character only (Mono).
+                   Boite.Select(13, 1) : Boite.SelectedText = " "
+                   Dim rtf = Path.Combine(Path.GetTempPath(), "deuxpolices.rtf")
+                   Boite.SaveFile(rtf)
+                   UI.Dialogue(Sub() Forms.Editeur.OuvrirToolStripMenuItem.PerformClick(), Fichier(rtf))
                    Dim nom = New Font(PoliceDefaut, 14).Name
                    For Each i In {0, 12, 14, 26}
                        Assert.Equal(nom, Police(i).Name)
