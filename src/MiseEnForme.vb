@@ -115,9 +115,11 @@ Module MiseEnForme
             If Not surMono Then m.Fond = rtb.SelectionBackColor
         End If
         If longueur = 1 OrElse (m.Police IsNot Nothing AndAlso Not (avecCouleurs AndAlso (m.Couleur.IsEmpty OrElse (m.Fond.IsEmpty And Not surMono)))) Then
-            ' A stretch that goes on the one before (same font, colour and highlight) joins it.
+            ' A stretch that goes on the one before (same font, colour and highlight) joins it,
+            ' unless that would cross a line end.
             Dim avant As Morceau = If(liste.Count > 0, liste(liste.Count - 1), Nothing)
-            If avant IsNot Nothing AndAlso avant.Debut + avant.Longueur = debut AndAlso Equals(avant.Police, m.Police) AndAlso avant.Couleur = m.Couleur AndAlso avant.Fond = m.Fond Then
+            If avant IsNot Nothing AndAlso avant.Debut + avant.Longueur = debut AndAlso Equals(avant.Police, m.Police) AndAlso avant.Couleur = m.Couleur AndAlso avant.Fond = m.Fond _
+                AndAlso texte.IndexOf(vbLf, avant.Debut, avant.Longueur + longueur) < 0 Then
                 avant.Longueur += longueur
             Else
                 liste.Add(m)

@@ -71,8 +71,6 @@ Public Class ImpressionTests
     Public Sub OuvrirRemetPoliceEtTailleParDefaut()
         UI.Run(Sub()
                    DeuxPolices()
-                   ' One paragraph: after a load, a later paragraph gets the default font on its first character only (Mono).
-                   Boite.Select(13, 1) : Boite.SelectedText = " "
                    Dim rtf = Path.Combine(Path.GetTempPath(), "deuxpolices.rtf")
                    Boite.SaveFile(rtf)
                    UI.Dialogue(Sub() Forms.Editeur.OuvrirToolStripMenuItem.PerformClick(), Fichier(rtf))
