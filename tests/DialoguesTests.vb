@@ -14,12 +14,6 @@ Public Class DialoguesTests
         Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Tous(x)))
     End Function
 
-    ''' <summary>Mono's file dialog: types the full path as the file name and clicks its button.</summary>
-    Private Sub Choisir(ByVal d As Form, ByVal fichier As String, ByVal texte As String)
-        Tous(d).OfType(Of ComboBox)().First(Function(c) c.Text = "").Text = fichier
-        Bouton(d, texte).PerformClick()
-    End Sub
-
     <Fact>
     Public Sub AProposMontreTitreVersionEtDescription()
         UI.Run(Sub()
@@ -46,7 +40,7 @@ Public Class DialoguesTests
                    Assert.Contains("enregistrer", vu)
                    Assert.Null(sauvegarde)
                    Assert.True(boite.Modified)
-                   UI.Dialogue(fermer, Sub(f) UI.Dialogue(Sub() Bouton(f, "Oui").PerformClick(), Sub(d) Choisir(d, fichier, "Save")))
+                   UI.Dialogue(fermer, Sub(f) UI.Dialogue(Sub() Bouton(f, "Oui").PerformClick(), Reponses.Fichier(fichier)))
                    Assert.False(boite.Modified)
                    Assert.Contains("texte", File.ReadAllText(fichier))
                    File.Delete(fichier)
@@ -144,7 +138,7 @@ Public Class DialoguesTests
                                             w.Write(xml)
                                         End Using
                                     End Using
-                                    UI.Dialogue(Sub() Forms.Editeur.OuvrirToolStripMenuItem.PerformClick(), Sub(d) Choisir(d, fichier, "Open"))
+                                    UI.Dialogue(Sub() Forms.Editeur.OuvrirToolStripMenuItem.PerformClick(), Reponses.Fichier(fichier))
                                     File.Delete(fichier)
                                     Return Forms.Editeur.RichTextBox1.Text
                                 End Function

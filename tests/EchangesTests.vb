@@ -50,10 +50,9 @@ Public Class EchangesTests
                                             End Sub
                    UI.Dialogue(Sub() ed.OuvrirToolStripMenuItem.PerformClick(),
                                Sub(f)
-                                   f.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = fichier
                                    avant.Add(f)
                                    erreurs.Start()
-                                   f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+                                   Reponses.Fichier(fichier)(f)
                                End Sub)
                    erreurs.Dispose()
                    File.Delete(fichier)

@@ -123,3 +123,24 @@ Friend Module UI
         Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x.Text}.Concat(Textes(x)))
     End Function
 End Module
+
+''' <summary>Réponses aux dialogues de Mono : fichier et couleur.</summary>
+Friend Module Reponses
+    ''' <summary>Écrit le chemin dans la zone « File name » et clique Open ou Save.</summary>
+    Public Function Fichier(ByVal chemin As String) As Action(Of Form)
+        Return Sub(f)
+                   f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = chemin
+                   f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open" Or b.Text = "Save").PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>Clique la case de base de cette couleur, puis OK.</summary>
+    Public Function Couleur(ByVal voulue As Color) As Action(Of Form)
+        Return Sub(f)
+                   Dim cas = f.Controls.Cast(Of Control)().First(Function(x) x.GetType().Name = "BaseColorControl").Controls.Cast(Of Control)() _
+                       .First(Function(x) voulue.Equals(x.GetType().GetProperty("InternalColor")?.GetValue(x)))
+                   cas.GetType().GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(cas, {EventArgs.Empty})
+                   f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+               End Sub
+    End Function
+End Module
