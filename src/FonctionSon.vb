@@ -105,22 +105,17 @@ Module FonctionSon
     ''' Colore chaque lettre cochée dans BtLettres, minuscule ou majuscule, de la couleur de son bouton.
     ''' </summary>
     Public Sub traitementLettres()
-        SuspendreEchoCar = True
-        With Editeur.RichTextBox1
-            Dim texte As String = .Text
-            For Each lettre In "ABCDEFGHIJKLMNOPQRSTUVWXYZ"
-                Dim choix As CheckBox = BtLettres.Controls.Find("CheckBox" & lettre, True)(0)
-                Dim bouton As Button = BtLettres.Controls.Find("Couleur" & lettre, True)(0)
-                If choix.Checked = False Then Continue For
-                For i = 0 To texte.Length - 1
-                    If Char.ToUpper(texte(i)) = lettre Then
-                        .Select(i, 1)
-                        .SelectionColor = bouton.BackColor
-                    End If
-                Next
+        Dim texte As String = Editeur.RichTextBox1.Text
+        For Each lettre In "ABCDEFGHIJKLMNOPQRSTUVWXYZ"
+            Dim choix As CheckBox = BtLettres.Controls.Find("CheckBox" & lettre, True)(0)
+            Dim bouton As Button = BtLettres.Controls.Find("Couleur" & lettre, True)(0)
+            If choix.Checked = False Then Continue For
+            For i = 0 To texte.Length - 1
+                If Char.ToUpper(texte(i)) = lettre Then
+                    ' colorierMuette colours the letter itself, with SuspendreEchoCar set.
+                    colorierMuette(i, 1, bouton.BackColor)
+                End If
             Next
-            .SelectionLength = 0
-        End With
-        SuspendreEchoCar = False
+        Next
     End Sub
 End Module
