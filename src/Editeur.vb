@@ -64,6 +64,7 @@ Public Class Editeur
 
         'On met tout en ordre pour démarrer
         RichTextBox1.Location = New Point(10, RichTextBox1.Location.Y)
+        RichTextBox1.Width = Me.Size.Width - 40
         RichTextBox1.DetectUrls = False
         RichTextBox1.SelectionBackColor = Color.White
         RichTextBox1.Select(0, 0)

@@ -6,6 +6,7 @@ Public Class DemarrageTests
     Public Sub DemarrageChargeMotsOutilsEtRelitLesPreferences()
         UI.Run(Sub()
                    Assert.Contains("les", liste_outils)
+                   Assert.InRange(Forms.Editeur.RichTextBox1.Right, 0, Forms.Editeur.ClientSize.Width)
                    Dim lire = GetType(Editeur).GetMethod("lecturePreferences", BindingFlags.NonPublic Or BindingFlags.Instance)
                    Dim fichier = Path.Combine(applicationPath, "Preferences.dat")
                    File.Delete(fichier)
