@@ -409,6 +409,7 @@ Public Class Editeur
     Private Sub AperçuavantimpressionToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AperçuavantimpressionToolStripMenuItem.Click
         'Standard Printpreview
 
+        PrintDocument1.PrintController = Nothing
         PrintPreviewDialog1.ShowDialog()
 
     End Sub
@@ -417,6 +418,7 @@ Public Class Editeur
     Private Sub ImprimerToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ImprimerToolStripMenuItem.Click
 
         If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            PrintDocument1.PrintController = New Printing.StandardPrintController
             Me.PrintDocument1.Print()
 
         End If

@@ -108,6 +108,7 @@ Public Class ImpressionTests
                    Boite.Select(Boite.Text.IndexOf("mot7 "), 4)
                    Boite.SelectionFont = New Font("DejaVu Serif", 30, FontStyle.Bold)
                    Boite.Select(0, 0)
+                   UI.Dialogue(Sub() Forms.Editeur.AperçuavantimpressionToolStripMenuItem.PerformClick())
                    UI.Dialogue(Sub() Forms.Editeur.ImprimerToolStripMenuItem.PerformClick(), Sub(f) f.AcceptButton.PerformClick())
                    Dim nouveau As String = Nothing
                    Assert.True(UI.Attendre(Function()
