@@ -201,7 +201,6 @@ Partial Class ConfigurerVoix
         '
         Me.FondO.AutoSize = True
         Me.FondO.BackColor = System.Drawing.Color.Yellow
-        Me.FondO.Checked = True
         Me.FondO.Location = New System.Drawing.Point(65, 25)
         Me.FondO.Name = "FondO"
         Me.FondO.Size = New System.Drawing.Size(51, 24)

@@ -74,10 +74,14 @@ Public Class ConfigurerVoix
                 End If
             End With
         Next
+        voicesynth.Dispose()
         ' Value must stay within -10..10 and 0..100 or it throws. Setting it does not raise
         ' Scroll.
         TrackBarVitesse.Value = vitesseLecture
         TrackBarVolume.Value = volumeLecture
+        ' The stored choice is shown. Checking one button first unchecks the other, whose handler
+        ' runs before its own, so fond keeps its value.
+        If fond Then FondO.Checked = True Else FondN.Checked = True
     End Sub
 
     Private Sub FondN_CheckedChanged(sender As Object, e As EventArgs) Handles FondN.CheckedChanged
@@ -85,7 +89,7 @@ Public Class ConfigurerVoix
     End Sub
 
     ''' <summary>
-    ''' FondO starts checked, so this runs while the form is built and sets fond to True.
+    ''' Neither button starts checked: Load checks the one that fond stores.
     ''' </summary>
     Private Sub FondO_CheckedChanged(sender As Object, e As EventArgs) Handles FondO.CheckedChanged
         fond = True

@@ -14,6 +14,13 @@ Public Class Preference
         Ligne1Defaut = CouleurLigne1.BackColor
         Ligne2Defaut = CouleurLigne2.BackColor
         Ligne3Defaut = CouleurLigne3.BackColor
+        ' Bold syllables and colouring while typing are stored here only, so Annuler keeps them.
+        SyllabeGras = SyllabeEnGrasO.Checked
+        If colorierSyl.Checked = True Then
+            SyllabeCF = 1
+        Else
+            SyllabeCF = 0
+        End If
 
         ' The editor gets the new font now, not only after a restart.
         Editeur.RichTextBox1.Font = New Font(PoliceDefaut, TaillePDefaut, FontStyle.Regular)
@@ -83,8 +90,8 @@ Public Class Preference
 
     Private Sub Preference_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If SyllabeGras = True Then
-            ' Setting Checked raises SyllabeEnGrasO_CheckedChanged, which sets SyllabeGras and
-            ' disables the colour buttons.
+            ' Setting Checked raises SyllabeEnGrasO_CheckedChanged, which disables the colour
+            ' buttons.
             SyllabeEnGrasO.Checked = True
             CouleurSyllabe1.BackColor = Color.Empty
             CouleurSyllabe2.BackColor = Color.Empty
@@ -146,22 +153,13 @@ Public Class Preference
         CouleurLigne1.BackColor = Ligne1Defaut
         CouleurLigne2.BackColor = Ligne2Defaut
         CouleurLigne3.BackColor = Ligne3Defaut
-        ' Raises colorierSyl_CheckedChanged when the box was checked, which resets SyllabeCF to 0.
+        ' OK then stores these two as well: no colouring while typing, syllables not in bold.
         colorierSyl.Checked = False
-        SyllabeGras = False
+        SyllabeEnGrasN.Checked = True
 
-    End Sub
-
-    Private Sub colorierSyl_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles colorierSyl.CheckedChanged
-        If colorierSyl.Checked = True Then
-            SyllabeCF = 1
-        Else
-            SyllabeCF = 0
-        End If
     End Sub
 
     Private Sub SyllabeEnGrasO_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SyllabeEnGrasO.CheckedChanged
-        SyllabeGras = True
         CouleurSyllabe1.Enabled = False
         CouleurSyllabe1.BackColor = Color.Empty
         CouleurSyllabe2.Enabled = False
@@ -170,7 +168,6 @@ Public Class Preference
 
 
     Private Sub SyllabeEnGrasN_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SyllabeEnGrasN.CheckedChanged
-        SyllabeGras = False
         CouleurSyllabe1.Enabled = True
         CouleurSyllabe1.BackColor = Syllabe1Defaut
         CouleurSyllabe2.Enabled = True

@@ -11,6 +11,7 @@ Imports System.Threading.Tasks
 
 Namespace System.Speech.Synthesis
     Public Class SpeechSynthesizer
+        Implements IDisposable
         Private Shared ReadOnly langues As New Dictionary(Of String, String) From {
             {"Microsoft Hortense Desktop", "fr"}, {"Microsoft Hazel Desktop", "en"},
             {"Microsoft Helena Desktop", "es"}, {"Microsoft Hedda Desktop", "de"},
@@ -100,6 +101,10 @@ Namespace System.Speech.Synthesis
                 enPause = False
                 Monitor.PulseAll(verrou)
             End SyncLock
+        End Sub
+
+        ''' <summary>espeak-ng runs once a prompt and ends: no engine stays open to release.</summary>
+        Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
 
         ''' <summary>

@@ -38,8 +38,9 @@ Public Class PreferenceTests
                    Assert.Equal({Color.Green.ToArgb(), Color.Silver.ToArgb()}, {Syllabe1Defaut.ToArgb(), MuettesDefaut.ToArgb()})
                    Preferences(Sub(p)
                                    p.CouleurLigne1.BackColor = Color.Pink : p.LabelTaille.Text = "9"
+                                   p.colorierSyl.Checked = False : p.SyllabeEnGrasN.Checked = True
                                End Sub, False)
-                   Assert.Equal({18.0F, Color.Blue.ToArgb()}, {TaillePDefaut, Ligne1Defaut.ToArgb()})
+                   Assert.Equal({18.0F, Color.Blue.ToArgb(), 1, True}, {TaillePDefaut, Ligne1Defaut.ToArgb(), SyllabeCF, SyllabeGras})
                    Preferences(Sub(p) p.ParametreDefaut.PerformClick())
                    Relire()
                    Assert.Equal({"Arial", "14.25", "0", "False"}, {PoliceDefaut, CStr(TaillePDefaut), CStr(SyllabeCF), CStr(SyllabeGras)})

@@ -146,6 +146,7 @@ Public Class ParoleTests
     <Fact>
     Public Sub ConfigurerVoixChoisitAnglais()
         UI.Run(Sub()
+                   fond = False
                    Dim vu = UI.Dialogue(Sub() Forms.Son.ToolStripButtonConfigurer.PerformClick(),
                                         Sub(f)
                                             Dim c = CType(f, ConfigurerVoix)
@@ -157,6 +158,7 @@ Public Class ParoleTests
                    Assert.NotNull(vu)
                    Assert.Equal("Microsoft Hazel Desktop", Voix)
                    Assert.Equal("Microsoft Hazel Desktop", Voixcar)
+                   Assert.True(Forms.ConfigurerVoix.FondN.Checked And Not fond)
                    Forms.Editeur.parametreParDefaut()
                    SapiVoix()
                End Sub)
