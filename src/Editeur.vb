@@ -107,9 +107,10 @@ Public Class Editeur
         'si un fichier a été ouvert à partir du gestionnaire de fichier on le lance
 
         arguments = Environment.GetCommandLineArgs()
-        ' arguments(0) is the program path. The first real argument is loaded as RTF.
+        ' arguments(0) is the program path. The first real argument is loaded as RTF, or as plain
+        ' text when it ends in .txt.
         If arguments.Length > 1 Then
-            RichTextBox1.LoadFile(arguments(1), RichTextBoxStreamType.RichText)
+            RichTextBox1.LoadFile(arguments(1), If(LCase(Path.GetExtension(arguments(1))) = ".txt", RichTextBoxStreamType.PlainText, RichTextBoxStreamType.RichText))
         Else
             Me.RichTextBox1.Text = ""
         End If
@@ -450,13 +451,13 @@ Public Class Editeur
 #Region "bouton formatage du texte et autres dans la barre d'outil"
 
     ''' <summary>
-    ''' The colour is applied whatever the dialog returns. On cancel, it is the colour the dialog
-    ''' was opened with.
+    ''' The colour chosen is applied. On cancel nothing changes, so a selection of several
+    ''' colours keeps them.
     ''' </summary>
     Private Sub ChangeFontColorButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeFontColorButton1.Click
         Dim ColorDlg As New ColorDialog()
         ColorDlg.Color = RichTextBox1.SelectionColor
-        ColorDlg.ShowDialog()
+        If ColorDlg.ShowDialog() <> DialogResult.OK Then Exit Sub
         SuspendreEchoCar = True
         RichTextBox1.SelectionColor = ColorDlg.Color
         RichTextBox1.Refresh()
@@ -476,7 +477,12 @@ Public Class Editeur
 
         SuspendreEchoCar = True
         FontDlg.Font = RichTextBox1.SelectionFont
-        FontDlg.ShowDialog()
+        ' On cancel nothing changes: a selection of several fonts has no SelectionFont, and the
+        ' dialog's own font would be applied to all of it.
+        If FontDlg.ShowDialog() <> DialogResult.OK Then
+            SuspendreEchoCar = False
+            Exit Sub
+        End If
 
         ' Only the name and size are taken from the dialog. Any style chosen in the dialog is not
         ' passed on.
@@ -651,9 +657,9 @@ Public Class Editeur
             '----Initialisation, mise a jour de la date mise a jour------------
             Dim fich As String = dialog.FileName
             ' These are the last four characters, for example ".txt", ".pdf" or ".odt", but "docx"
-            ' has no dot, which is why the Word branch tests "docx". The comparisons are
-            ' case-sensitive.
-            Dim ext As String = Mid(fich, fich.Length - 3)
+            ' has no dot, which is why the Word branch tests "docx". They are put in lower case, so
+            ' "COURS.PDF" opens as ".pdf".
+            Dim ext As String = LCase(Mid(fich, fich.Length - 3))
             Dim txt As String = fich.Substring(0, fich.Length - 4) & ".txt"
             Dim fichtexte As String
             ' This is the first backslash, not the last. For "C:\Docs\cours.pdf" the index is 2
@@ -693,8 +699,10 @@ Public Class Editeur
                     monProc.StartInfo.Arguments = " -eol dos " + ArgumentCite(fichTemp1) + " " + ArgumentCite(fichTemp2)
                     monProc.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
                     monProc.StartInfo.CreateNoWindow = True
-                    monProc.StartInfo.RedirectStandardOutput = True
-                    monProc.StartInfo.RedirectStandardError = True
+                    ' Its output and errors are not read, so they are not redirected: a full pipe
+                    ' would stop the converter and WaitForExit with it.
+                    monProc.StartInfo.RedirectStandardOutput = False
+                    monProc.StartInfo.RedirectStandardError = False
                     monProc.StartInfo.RedirectStandardInput = True
                     monProc.StartInfo.UseShellExecute = False
                     monProc.StartInfo.ErrorDialog = False
@@ -1058,8 +1066,8 @@ Public Class Editeur
         monClipboardObject = Clipboard.GetDataObject()
         Try
 
-            ' LibreOffice is driven by late-bound UNO automation. Any failure, including no
-            ' LibreOffice at all, is swallowed and nothing is pasted.
+            ' LibreOffice is driven by late-bound UNO automation. On any failure, including no
+            ' LibreOffice at all, nothing is pasted and a message says so.
             oServiceManager = CreateObject("com.sun.star.serviceManager")
             oDesk = oServiceManager.createInstance("com.sun.star.frame.Desktop")
             oDispatchHelper = oServiceManager.createInstance(
@@ -1075,6 +1083,7 @@ Public Class Editeur
             oDispatchHelper.executeDispatch(oWriterDoc.currentController.Frame,
                 ".uno:Paste", "", 0, args)
         Catch
+            MsgBox("Libre-Office n'est pas prêt :" + vbCrLf + "Le texte n'a pas été exporté")
         Finally
             oDispatchHelper = Nothing
             oServiceManager = Nothing
@@ -1110,7 +1119,7 @@ Public Class Editeur
             oDispatchHelper = oServiceManager.createInstance(
                           "com.sun.star.frame.DispatchHelper")
             ' This works on the frame that is active in LibreOffice. Without one, the dispatches
-            ' fail and the Paste below is skipped.
+            ' fail, the Paste below is skipped and a message says so.
             oWriterDoc = oDesk.CurrentFrame
 
 
@@ -1132,6 +1141,7 @@ Public Class Editeur
             SuspendreEchoCar = False
 
         Catch
+            MsgBox("Libre-Office n'est pas prêt :" + vbCrLf + "Ouvrez le document dans Libre-Office et recliquez sur le bouton 'Importer depuis Libre-Office'")
         End Try
 
         'écrire la copie en focus sur richtextbox1 et remettre clipboard avec son contenu initial
@@ -1301,12 +1311,15 @@ Public Class Editeur
 
                 ' Images are inserted by pasting through the clipboard. The previous content is
                 ' put back only when the paste happened.
-                Clipboard.SetImage(Image.FromFile(monOpendialog.FileName))
+                Dim imageChoisie As Image = Image.FromFile(monOpendialog.FileName)
+                Clipboard.SetImage(imageChoisie)
                 Dim fmt As DataFormats.Format = DataFormats.GetFormat(DataFormats.Bitmap)
                 If RichTextBox1.CanPaste(fmt) Then
 
                     RichTextBox1.Paste()
                     Clipboard.SetDataObject(cNew)
+                    ' Image.FromFile keeps the file open until the image is disposed.
+                    imageChoisie.Dispose()
                 End If
             Catch
                 MsgBox("Impossible d'insérer l'image sélectionnée")

@@ -34,6 +34,8 @@ Public Class Son
                 speaker.SetOutputToDefaultAudioDevice()
                 MessageBox.Show("Fichier créé avec succès.", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Catch ex As Exception
+                ' Later readings go to the speakers again, not to this file.
+                speaker.SetOutputToDefaultAudioDevice()
                 MessageBox.Show("Une erreur est survenue lors de la création du fichier." & vbCrLf & ex.Message, "File error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End Try

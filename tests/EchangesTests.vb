@@ -34,10 +34,12 @@ Public Class EchangesTests
         UI.Run(Sub()
                    Dim ed = Forms.Editeur
                    Dim fichier = Path.Combine(Path.GetTempPath(), "echanges test.pdf")
+                   ' Each unknown operator "zz" makes pdftotext write a warning: 128 kB of them in all.
+                   Dim flux = "BT /F1 12 Tf 10 50 Td (Le chat) Tj ET" & String.Concat(Enumerable.Repeat(" zz", 3000))
                    File.WriteAllText(fichier, "%PDF-1.4" & vbLf & "1 0 obj<</Type/Catalog/Pages 2 0 R>>endobj" & vbLf &
                        "2 0 obj<</Type/Pages/Kids[3 0 R]/Count 1>>endobj" & vbLf &
                        "3 0 obj<</Type/Page/Parent 2 0 R/MediaBox[0 0 300 100]/Contents 4 0 R/Resources<</Font<</F1 5 0 R>>>>>>endobj" & vbLf &
-                       "4 0 obj<</Length 38>>stream" & vbLf & "BT /F1 12 Tf 10 50 Td (Le chat) Tj ET" & vbLf & "endstream endobj" & vbLf &
+                       "4 0 obj<</Length " & flux.Length & ">>stream" & vbLf & flux & vbLf & "endstream endobj" & vbLf &
                        "5 0 obj<</Type/Font/Subtype/Type1/BaseFont/Helvetica>>endobj" & vbLf & "trailer<</Root 1 0 R>>" & vbLf & "%%EOF" & vbLf)
                    ' The file is typed into the dialog; an error message after it is closed and kept.
                    Dim message As String = Nothing

@@ -15,7 +15,7 @@ Public Class FichierTests
     Public Sub OuvrirChargeTxtEtRtf()
         UI.Run(Sub()
                    Dim r = Forms.Editeur.RichTextBox1
-                   Dim txt = Path.Combine(Path.GetTempPath(), "ouvrir.txt"), rtf = Path.ChangeExtension(txt, ".rtf")
+                   Dim txt = Path.Combine(Path.GetTempPath(), "majuscules.TXT"), rtf = Path.ChangeExtension(txt, ".rtf")
                    File.WriteAllText(txt, "texte simple")
                    Dim courier As New Font("Courier New", 20)
                    r.Text = "riche" : r.SelectAll() : r.SelectionColor = Color.Red : r.SaveFile(rtf)
@@ -39,16 +39,30 @@ Public Class FichierTests
         UI.Run(Sub()
                    Dim rtf = Path.Combine(Path.GetTempPath(), "commande.rtf"), vert = Color.FromArgb(1, 200, 3).ToArgb()
                    File.WriteAllText(rtf, "{\rtf1{\colortbl;\red1\green200\blue3;}\cf1\fs144 MMMM\par}")
-                   Dim exe = Path.Combine(applicationPath, "DordeRo.exe")
-                   ' Le texte vert du fichier paraît à l'écran, dans la fenêtre du programme lancé avec lui.
-                   Using programme = Process.Start("mono", """" & exe & """ """ & rtf & """"), ecran As New Bitmap(800, 400), g = Graphics.FromImage(ecran)
-                       Dim vu = UI.Attendre(Function()
-                                                g.CopyFromScreen(0, 0, 0, 0, ecran.Size)
-                                                Return Enumerable.Range(0, 80000).Any(Function(i) ecran.GetPixel((i Mod 400) * 2, (i \ 400) * 2).ToArgb() = vert)
-                                            End Function, 30000)
-                       programme.Kill()
-                       Assert.True(vu)
-                   End Using
+                   Dim exe = Path.Combine(applicationPath, "DordeRo.exe"), txt = Path.ChangeExtension(rtf, ".txt")
+                   File.Copy(rtf, txt, True)
+                   ' Lance le programme avec le fichier, la fenêtre des tests cachée : son bouton vert citron
+                   ' paraît-il à l'écran (sa fenêtre est dessinée), puis, dans le délai, le texte vert ?
+                   Dim lancer = Function(fichier As String, delai As Integer) As Boolean()
+                                    Using programme = Process.Start("mono", """" & exe & """ """ & fichier & """"), ecran As New Bitmap(800, 400), g = Graphics.FromImage(ecran)
+                                        Dim voit = Function(couleur As Integer) As Boolean
+                                                       g.CopyFromScreen(0, 0, 0, 0, ecran.Size)
+                                                       Return Enumerable.Range(0, 80000).Any(Function(i) ecran.GetPixel((i Mod 400) * 2, (i \ 400) * 2).ToArgb() = couleur)
+                                                   End Function
+                                        Dim vu = {UI.Attendre(Function() voit(Color.LimeGreen.ToArgb()), 30000), UI.Attendre(Function() voit(vert), delai)}
+                                        programme.Kill()
+                                        programme.WaitForExit()
+                                        Return vu
+                                    End Using
+                                End Function
+                   Forms.Editeur.Hide()
+                   Try
+                       ' Un .txt s'ouvre en texte simple : le même RTF y paraît tel quel, en noir.
+                       Assert.Equal({True, False}, lancer(txt, 3000))
+                       Assert.Equal({True, True}, lancer(rtf, 30000))
+                   Finally
+                       Forms.Editeur.Show()
+                   End Try
                End Sub)
     End Sub
 
@@ -175,6 +189,7 @@ Public Class BarreOutilsTests
                    r.Text = "un deux"
                    r.Select(0, 2)
                    UI.Dialogue(Sub() e.ChangeFontColorButton1.PerformClick(), Couleur(Color.Red))
+                   r.Select(0, 7) : UI.Dialogue(Sub() e.ChangeFontColorButton1.PerformClick())
                    r.Select(0, 1)
                    Assert.Equal(Color.Red.ToArgb(), r.SelectionColor.ToArgb())
                    r.Select(3, 4)
