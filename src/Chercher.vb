@@ -24,24 +24,24 @@ Public Class Chercher
 
     End Function
     Private Sub bttnFindNext_Click(sender As Object, e As EventArgs) Handles bttnFindNext.Click
-        Dim indexPos, staringPos, searchLimit As Integer
+        Dim indexPos, startingPos, searchLimit As Integer
 
         Dim searchMode As RichTextBoxFinds = SetSearchMode()
 
         ' Upward searches cover only the text before the caret, and the Reverse flag returns the
         ' last match in that range.
         If RBHaut.Checked Then
-            staringPos = 0
+            startingPos = 0
             searchLimit = Editeur.RichTextBox1.SelectionStart
         Else
             ' Starting after the current selection keeps Find Next from matching the same text
             ' again.
-            staringPos = Editeur.RichTextBox1.SelectionStart + Editeur.RichTextBox1.SelectionLength
+            startingPos = Editeur.RichTextBox1.SelectionStart + Editeur.RichTextBox1.SelectionLength
             searchLimit = Editeur.RichTextBox1.TextLength
         End If
 
 
-        indexPos = Editeur.RichTextBox1.Find(txtSearchWord.Text, staringPos, searchLimit, searchMode)
+        indexPos = Editeur.RichTextBox1.Find(txtSearchWord.Text, startingPos, searchLimit, searchMode)
 
         If indexPos = -1 Then MsgBox("Il n'y a plus de correspondance") : Exit Sub
 

@@ -83,8 +83,8 @@ Partial Class Editeur
         Me.ChangeHighliterColorButton1 = New System.Windows.Forms.ToolStripButton()
         Me.ChangerCouleurSurlignage1 = New System.Windows.Forms.ToolStripButton()
         Me.BoutonColorierLigne = New System.Windows.Forms.ToolStripDropDownButton()
-        Me.BoutonColoier3 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.BoutonColoier2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BoutonColorier3 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BoutonColorier2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator6 = New System.Windows.Forms.ToolStripSeparator()
         Me.alignLeftButton1 = New System.Windows.Forms.ToolStripButton()
         Me.AlignCenterButton1 = New System.Windows.Forms.ToolStripButton()
@@ -578,7 +578,7 @@ Partial Class Editeur
         'BoutonColorierLigne
         '
         Me.BoutonColorierLigne.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.BoutonColorierLigne.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BoutonColoier3, Me.BoutonColoier2})
+        Me.BoutonColorierLigne.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BoutonColorier3, Me.BoutonColorier2})
         Me.BoutonColorierLigne.Image = CType(resources.GetObject("BoutonColorierLigne.Image"), System.Drawing.Image)
         Me.BoutonColorierLigne.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         Me.BoutonColorierLigne.ImageTransparentColor = System.Drawing.Color.Magenta
@@ -587,17 +587,17 @@ Partial Class Editeur
         Me.BoutonColorierLigne.Size = New System.Drawing.Size(45, 36)
         Me.BoutonColorierLigne.Text = "Colorier les lignes en deux ou trois couleurs"
         '
-        'BoutonColoier3
+        'BoutonColorier3
         '
-        Me.BoutonColoier3.Name = "BoutonColoier3"
-        Me.BoutonColoier3.Size = New System.Drawing.Size(189, 22)
-        Me.BoutonColoier3.Text = "Colorier en 3 couleurs"
+        Me.BoutonColorier3.Name = "BoutonColorier3"
+        Me.BoutonColorier3.Size = New System.Drawing.Size(189, 22)
+        Me.BoutonColorier3.Text = "Colorier en 3 couleurs"
         '
-        'BoutonColoier2
+        'BoutonColorier2
         '
-        Me.BoutonColoier2.Name = "BoutonColoier2"
-        Me.BoutonColoier2.Size = New System.Drawing.Size(189, 22)
-        Me.BoutonColoier2.Text = "Colorier en 2 couleurs"
+        Me.BoutonColorier2.Name = "BoutonColorier2"
+        Me.BoutonColorier2.Size = New System.Drawing.Size(189, 22)
+        Me.BoutonColorier2.Text = "Colorier en 2 couleurs"
         '
         'ToolStripSeparator6
         '
@@ -861,8 +861,8 @@ End Sub
     Friend WithEvents ChangeHighliterColorButton1 As ToolStripButton
     Friend WithEvents ToolStripSeparator6 As ToolStripSeparator
     Friend WithEvents BoutonColorierLigne As ToolStripDropDownButton
-    Friend WithEvents BoutonColoier3 As ToolStripMenuItem
-    Friend WithEvents BoutonColoier2 As ToolStripMenuItem
+    Friend WithEvents BoutonColorier3 As ToolStripMenuItem
+    Friend WithEvents BoutonColorier2 As ToolStripMenuItem
     Friend WithEvents IndenteButton1 As ToolStripButton
     Friend WithEvents NonIndenteButton1 As ToolStripButton
     Friend WithEvents ListePuce1 As ToolStripButton

@@ -1161,7 +1161,7 @@ Public Class Editeur
 
 #Region " appel à la palette, au type de syllabation et au colorier son ou lettre"
 
-    Private Sub RichTextBox1__KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles RichTextBox1.KeyDown
+    Private Sub RichTextBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles RichTextBox1.KeyDown
 
         Try
             'si les modes echo son sont corrects , on lance l'echo du mot lors d'un appui  sur :
@@ -1284,13 +1284,13 @@ Public Class Editeur
 
     End Sub
 
-    Private Sub BoutonColorier2_Click(sender As Object, e As EventArgs) Handles BoutonColoier2.Click
+    Private Sub BoutonColorier2_Click(sender As Object, e As EventArgs) Handles BoutonColorier2.Click
         'appel de la classe pour colorier deux lignes et les syllabes
 
         ColorierLignes.ColorierLigne2(RichTextBox1)
     End Sub
 
-    Private Sub BoutonColorier3_Click(sender As Object, e As EventArgs) Handles BoutonColoier3.Click
+    Private Sub BoutonColorier3_Click(sender As Object, e As EventArgs) Handles BoutonColorier3.Click
         'appel de la classe pour colorier trois lignes et les syllabes
         ColorierLignes.ColorierLigne3(RichTextBox1)
     End Sub

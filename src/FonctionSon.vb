@@ -21,7 +21,7 @@ Module FonctionSon
     ''' pas prise par deux sons.
     ''' </summary>
     Public Sub traitementPhonemes()
-        Dim foc = SyllabeCF
+        Dim syllabeCFSauve = SyllabeCF
         SyllabeCF = 0
         preTraitement()
         With phoneme
@@ -65,7 +65,7 @@ Module FonctionSon
                 traitementMuette(.CouleurMuette.BackColor)
             End If
         End With
-        SyllabeCF = foc
+        SyllabeCF = syllabeCFSauve
         If VariablesGlobales.SyllabeCF = 1 Then
             Editeur.RichTextBox1.SelectionStart = Editeur.RichTextBox1.Text.Length
             Editeur.RichTextBox1.SelectionLength = 0

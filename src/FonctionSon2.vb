@@ -222,7 +222,7 @@ Module FonctionSon2
     ''' </summary>
     Public Sub traitementPhonemes2()
         ' SyllabeCF is held at 0 while the colouring runs, then restored to its saved value.
-        Dim foc = SyllabeCF
+        Dim syllabeCFSauve = SyllabeCF
         SyllabeCF = 0
         preTraitement()
         If phoneme2.CheckBoxBR.Checked = True Then
@@ -278,7 +278,7 @@ Module FonctionSon2
         If phoneme2.CheckBoxMuette.Checked = True Then
             traitementMuette(phoneme2.CouleurMuette.BackColor)
         End If
-        SyllabeCF = foc
+        SyllabeCF = syllabeCFSauve
         ' When SyllabeCF is 1, the caret moves to the end of the text with nothing selected.
         If VariablesGlobales.SyllabeCF = 1 Then
             Editeur.RichTextBox1.SelectionStart = Editeur.RichTextBox1.Text.Length

@@ -28,7 +28,7 @@ Public Class LignesTests
     <Fact>
     Public Sub DeuxCouleursAlternentLesLignes()
         UI.Run(Sub()
-                   Dim c = Colorier("un" & vbLf & "deux" & vbLf & "trois", Forms.Editeur.BoutonColoier2)
+                   Dim c = Colorier("un" & vbLf & "deux" & vbLf & "trois", Forms.Editeur.BoutonColorier2)
                    Assert.Equal({Color.Blue, Color.Blue, Color.Red, Color.Red, Color.Blue, Color.Blue}, c)
                End Sub)
     End Sub
@@ -36,7 +36,7 @@ Public Class LignesTests
     <Fact>
     Public Sub TroisCouleursRepartentALaQuatriemeLigne()
         UI.Run(Sub()
-                   Dim c = Colorier("un" & vbLf & "deux" & vbLf & "trois" & vbLf & "quatre", Forms.Editeur.BoutonColoier3)
+                   Dim c = Colorier("un" & vbLf & "deux" & vbLf & "trois" & vbLf & "quatre", Forms.Editeur.BoutonColorier3)
                    Assert.Equal({Color.Blue, Color.Blue, Color.Red, Color.Red, Color.Green, Color.Green, Color.Blue, Color.Blue}, c)
                End Sub)
     End Sub
@@ -49,7 +49,7 @@ Public Class LignesTests
                    Dim largeur = boite.Width
                    boite.Width = 120
                    Try
-                       Dim c = Colorier("le chat noir dort sur le tapis rouge du salon", Forms.Editeur.BoutonColoier2)
+                       Dim c = Colorier("le chat noir dort sur le tapis rouge du salon", Forms.Editeur.BoutonColorier2)
                        Assert.True(c.Count >= 6)
                        Assert.Equal(Enumerable.Range(0, c.Count).Select(Function(k) If(k \ 2 Mod 2 = 0, Color.Blue, Color.Red)), c)
                    Finally

@@ -109,7 +109,7 @@ Public Class ParoleTests
                    Forms.Editeur.BoutonEchoMot.PerformClick()
                    rtb().Text = "le chat"
                    rtb().Select(7, 0)
-                   Dim parole = Dit(Sub() Terminer(Sub() Appeler("RichTextBox1__KeyPress", rtb(), New KeyEventArgs(Keys.Space))))
+                   Dim parole = Dit(Sub() Terminer(Sub() Appeler("RichTextBox1_KeyDown", rtb(), New KeyEventArgs(Keys.Space))))
                    Assert.Equal("chat", parole)
                    Forms.Editeur.BoutonEchoMotOff.PerformClick()
                    Assert.False(EchoOn)
