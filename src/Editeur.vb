@@ -1171,10 +1171,10 @@ Public Class Editeur
             If EchoOn = True Then
                 Select Case e.KeyCode
                     ' KeyDown fires before the character is inserted, so the word read is the one
-                    ' just finished. The term "110 And e.KeyValue = 110" is a bitwise And with a
-                    ' Boolean: it gives 110 (Keys.Decimal, the keypad point) when KeyValue is 110,
-                    ' and 0 otherwise.
-                    Case Keys.Space, Keys.Oem8, Keys.OemPeriod, Keys.OemQuestion, Keys.Oemcomma, 110 And e.KeyValue = 110
+                    ' just finished. The term "Keys.Decimal And e.KeyValue = Keys.Decimal" is a
+                    ' bitwise And with a Boolean: it gives Keys.Decimal (the keypad point) when
+                    ' KeyValue is Keys.Decimal, and 0 otherwise.
+                    Case Keys.Space, Keys.Oem8, Keys.OemPeriod, Keys.OemQuestion, Keys.Oemcomma, Keys.Decimal And e.KeyValue = Keys.Decimal
                         Son.EchoMot()
 
                 End Select
@@ -1186,7 +1186,7 @@ Public Class Editeur
                 Select Case e.KeyCode
                     ' Return also ends a word for syllable colouring, but not for the word echo
                     ' above.
-                    Case Keys.Space, Keys.Oem8, Keys.OemPeriod, Keys.OemQuestion, Keys.Oemcomma, 110 And e.KeyValue = 110, Keys.Return
+                    Case Keys.Space, Keys.Oem8, Keys.OemPeriod, Keys.OemQuestion, Keys.Oemcomma, Keys.Decimal And e.KeyValue = Keys.Decimal, Keys.Return
                         Call Syllabe.syllabeUnMot()
                 End Select
             End If

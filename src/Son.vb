@@ -24,8 +24,7 @@ Public Class Son
         speaker.Rate = 0
         speaker.Volume = 100
 
-        ' A value of 1 is DialogResult.OK.
-        If (SaveFile1.ShowDialog = 1 And SaveFile1.FileName.Length > 0) Then
+        If (SaveFile1.ShowDialog = DialogResult.OK And SaveFile1.FileName.Length > 0) Then
             Try
                 speaker.SetOutputToWaveFile(SaveFile1.FileName)
                 ' Speak runs synchronously, so the form waits until the file is written.
