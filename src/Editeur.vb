@@ -305,7 +305,7 @@ Public Class Editeur
                 ' sauvegarderPreferences. An older, shorter list throws on the first missing index
                 ' and falls back to parametreParDefaut.
                 PoliceDefaut = preference(0)
-                TaillePDefaut = (preference(1))
+                TaillePDefaut = preference(1)
 
                 Syllabe1Defaut = ColorTranslator.FromHtml(preference(2))
                 Syllabe2Defaut = ColorTranslator.FromHtml(preference(3))
@@ -315,8 +315,8 @@ Public Class Editeur
                 Ligne2Defaut = ColorTranslator.FromHtml(preference(6))
                 Ligne3Defaut = ColorTranslator.FromHtml(preference(7))
 
-                RichTextBox1.Font = New Font(PoliceDefaut, CSng(TaillePDefaut), FontStyle.Regular)
-                Voix = CStr(preference(8))
+                RichTextBox1.Font = New Font(PoliceDefaut, TaillePDefaut, FontStyle.Regular)
+                Voix = preference(8)
                 volumeLecture = preference(9)
                 vitesseLecture = preference(10)
                 fond = preference(11)
@@ -386,10 +386,10 @@ Public Class Editeur
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
 
-        Dim nTotalLength As Long = RichTextBox1.TextLength
+        Dim nTotalLength As Integer = RichTextBox1.TextLength
         'print the RTB contents a page at a time
 
-        m_nFirstCharOnPage = MiseEnForme.FormatRange(False, e, m_nFirstCharOnPage, CInt(nTotalLength), RichTextBox1)
+        m_nFirstCharOnPage = MiseEnForme.FormatRange(False, e, m_nFirstCharOnPage, nTotalLength, RichTextBox1)
 
         If m_nFirstCharOnPage < nTotalLength Then
             e.HasMorePages = True
@@ -429,10 +429,9 @@ Public Class Editeur
 
 
     Private Sub MiseEnPageToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MiseEnPageToolStripMenuItem.Click
-        Dim ret As Integer
         PageSetupDialog1.ShowDialog()
         ' The display is re-laid out to the new page width chosen in the dialog.
-        ret = modWYSIWYG.WYSIWYG_RTF(RichTextBox1, PrintDocument1)
+        modWYSIWYG.WYSIWYG_RTF(RichTextBox1, PrintDocument1)
         RichTextBox1.Refresh()
     End Sub
 
@@ -577,7 +576,6 @@ Public Class Editeur
     Private Sub alignLeftButton1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles alignLeftButton1.Click
         SuspendreEchoCar = True
         RichTextBox1.SelectionAlignment = HorizontalAlignment.Left
-        Dim riche As String = RichTextBox1.Rtf
         SuspendreEchoCar = False
     End Sub
 
@@ -647,7 +645,6 @@ Public Class Editeur
 
         Dim dialog As New OpenFileDialog
         Dim monProc As New System.Diagnostics.Process
-        Dim argument(2) As Object
         dialog.Filter = "Texte|*.rtf;*.txt;*.pdf;*.docx;*.odt;"
         'on filtre les fichiers qui ont les extensions rtf, txt pdf docx odt pour l'ouverture
         If dialog.ShowDialog = DialogResult.OK And dialog.FileName.Length > 0 Then
@@ -660,8 +657,6 @@ Public Class Editeur
             ' has no dot, which is why the Word branch tests "docx". They are put in lower case, so
             ' "COURS.PDF" opens as ".pdf".
             Dim ext As String = LCase(Mid(fich, fich.Length - 3))
-            Dim txt As String = fich.Substring(0, fich.Length - 4) & ".txt"
-            Dim fichtexte As String
             ' This is the first backslash, not the last. For "C:\Docs\cours.pdf" the index is 2
             ' and repertoire is "C:\", so TempSy is created at the root of the file's drive.
             Dim index As Integer = fich.IndexOf("\"c)
@@ -914,10 +909,7 @@ Public Class Editeur
         'copie le document dans writer ('importer depuis opne-office')
 
         Dim args() As Object = New Object() {}
-        Dim oServiceManager, oDesk, oDispatchHelper, oDispatcher, _
-        oWriterDoc, oUnoService, oProp() As Object
-        Dim oFrame As Object
-        Dim vInstance As Object
+        Dim oServiceManager, oDesk, oDispatchHelper, oWriterDoc As Object
         Try
             oServiceManager = CreateObject("com.sun.star.serviceManager")
             oDesk = oServiceManager.createInstance("com.sun.star.frame.Desktop")
@@ -1060,8 +1052,7 @@ Public Class Editeur
         'copie le contenu de RichTextBox1 dans Writer de Open-office
 
         Dim args() As Object = New Object() {}
-        Dim oServiceManager, oDesk, oDispatchHelper, oDispatcher, _
-        oWriterDoc, oUnoService, oProp() As Object
+        Dim oServiceManager, oDesk, oDispatchHelper, oWriterDoc As Object
         Dim monClipboardObject As Object
         monClipboardObject = Clipboard.GetDataObject()
         Try
@@ -1105,10 +1096,8 @@ Public Class Editeur
 
         ' on copie le contenu du document d'open office writer (le document en cours s'il y en a un)
 
-        Dim oInteractionHandler As Object
         Dim args() As Object = New Object() {}
-        Dim oServiceManager, oDesk, oDispatchHelper, oDispatcher, _
-        oWriterDoc, oUnoService, oProp() As Object
+        Dim oServiceManager, oDesk, oDispatchHelper, oWriterDoc As Object
 
         Dim monClipboardObject As Object
         monClipboardObject = Clipboard.GetDataObject()
